@@ -7,6 +7,15 @@ Partial Public Class valsaRixDataSet
     Partial Public Class tblDepartmentRow
         Inherits Global.System.Data.DataRow
         
+        Private tabletblDepartment As tblDepartmentDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblDepartment = CType(Me.Table,tblDepartmentDataTable)
+        End Sub
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Function GettblAccessRightsDepartmentRows() As tblAccessRightsDepartmentRow()
@@ -588,6 +597,73 @@ Partial Public Class valsaRixDataSet
                 Me(Me.tabletblHolidays.Date12HoursColumn) = value
             End Set
         End Property
+        
+    End Class    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class tblJobRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tabletblJob As tblJobDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblJob = CType(Me.Table,tblJobDataTable)
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class tblJuryRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tabletblJury As tblJuryDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblJury = CType(Me.Table,tblJuryDataTable)
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class tblLocationRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tabletblLocation As tblLocationDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblLocation = CType(Me.Table,tblLocationDataTable)
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class tblMessagesRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tabletblMessages As tblMessagesDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblMessages = CType(Me.Table,tblMessagesDataTable)
+        End Sub
         
     End Class
     

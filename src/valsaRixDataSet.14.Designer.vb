@@ -559,6 +559,39 @@ Partial Public Class valsaRixDataSet
             End Set
         End Property
         
+    End Class    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class tblSystemRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tabletblSystem As tblSystemDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblSystem = CType(Me.Table,tblSystemDataTable)
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class tblTotalsRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tabletblTotals As tblTotalsDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblTotals = CType(Me.Table,tblTotalsDataTable)
+        End Sub
+        
     End Class
     
 End Class

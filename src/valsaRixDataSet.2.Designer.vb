@@ -63,6 +63,43 @@ Partial Public Class valsaRixDataSet
         
         Private columnAbsent As Global.System.Data.DataColumn
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblDaily"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event tblDailyRowChanging As tblDailyRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event tblDailyRowChanged As tblDailyRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event tblDailyRowDeleting As tblDailyRowChangeEventHandler
+        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event tblDailyRowDeleted As tblDailyRowChangeEventHandler
         
@@ -689,6 +726,75 @@ Partial Public Class valsaRixDataSet
             End Get
         End Property
         
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event tblDayPartsRowChanging As tblDayPartsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event tblDayPartsRowChanged As tblDayPartsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event tblDayPartsRowDeleting As tblDayPartsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event tblDayPartsRowDeleted As tblDayPartsRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnidxDayPart = MyBase.Columns("idxDayPart")
+            Me.columnPayrateIndex = MyBase.Columns("PayrateIndex")
+            Me.columnPayrateName = MyBase.Columns("PayrateName")
+            Me.columnPayRateMult = MyBase.Columns("PayRateMult")
+            Me.columnPayRateAddition = MyBase.Columns("PayRateAddition")
+            Me.columnEnable1Mon = MyBase.Columns("Enable1Mon")
+            Me.columnEnable1Tue = MyBase.Columns("Enable1Tue")
+            Me.columnEnable1Wed = MyBase.Columns("Enable1Wed")
+            Me.columnEnable1Thu = MyBase.Columns("Enable1Thu")
+            Me.columnEnable1Fri = MyBase.Columns("Enable1Fri")
+            Me.columnEnable1Sat = MyBase.Columns("Enable1Sat")
+            Me.columnEnable1Sun = MyBase.Columns("Enable1Sun")
+            Me.columnEnable1Hol = MyBase.Columns("Enable1Hol")
+            Me.columnStart1Mon = MyBase.Columns("Start1Mon")
+            Me.columnStart1Tue = MyBase.Columns("Start1Tue")
+            Me.columnStart1Wed = MyBase.Columns("Start1Wed")
+            Me.columnStart1Thu = MyBase.Columns("Start1Thu")
+            Me.columnStart1Fri = MyBase.Columns("Start1Fri")
+            Me.columnStart1Sat = MyBase.Columns("Start1Sat")
+            Me.columnStart1Sun = MyBase.Columns("Start1Sun")
+            Me.columnStart1Hol = MyBase.Columns("Start1Hol")
+            Me.columnEnd1Mon = MyBase.Columns("End1Mon")
+            Me.columnEnd1Tue = MyBase.Columns("End1Tue")
+            Me.columnEnd1Wed = MyBase.Columns("End1Wed")
+            Me.columnEnd1Thu = MyBase.Columns("End1Thu")
+            Me.columnEnd1Fri = MyBase.Columns("End1Fri")
+            Me.columnEnd1Sat = MyBase.Columns("End1Sat")
+            Me.columnEnd1Sun = MyBase.Columns("End1Sun")
+            Me.columnEnd1Hol = MyBase.Columns("End1Hol")
+            Me.columnEnable2Mon = MyBase.Columns("Enable2Mon")
+            Me.columnEnable2Tue = MyBase.Columns("Enable2Tue")
+            Me.columnEnable2Wed = MyBase.Columns("Enable2Wed")
+            Me.columnEnable2Thu = MyBase.Columns("Enable2Thu")
+            Me.columnEnable2Fri = MyBase.Columns("Enable2Fri")
+            Me.columnEnable2Sat = MyBase.Columns("Enable2Sat")
+            Me.columnEnable2Sun = MyBase.Columns("Enable2Sun")
+            Me.columnEnable2Hol = MyBase.Columns("Enable2Hol")
+            Me.columnStart2Mon = MyBase.Columns("Start2Mon")
+            Me.columnStart2Tue = MyBase.Columns("Start2Tue")
+            Me.columnStart2Wed = MyBase.Columns("Start2Wed")
+            Me.columnStart2Thu = MyBase.Columns("Start2Thu")
+            Me.columnStart2Fri = MyBase.Columns("Start2Fri")
+            Me.columnStart2Sat = MyBase.Columns("Start2Sat")
+            Me.columnStart2Sun = MyBase.Columns("Start2Sun")
+            Me.columnStart2Hol = MyBase.Columns("Start2Hol")
+            Me.columnEnd2Mon = MyBase.Columns("End2Mon")
+            Me.columnEnd2Tue = MyBase.Columns("End2Tue")
+            Me.columnEnd2Wed = MyBase.Columns("End2Wed")
+            Me.columnEnd2Thu = MyBase.Columns("End2Thu")
+            Me.columnEnd2Fri = MyBase.Columns("End2Fri")
+            Me.columnEnd2Sat = MyBase.Columns("End2Sat")
+            Me.columnEnd2Sun = MyBase.Columns("End2Sun")
+            Me.columnEnd2Hol = MyBase.Columns("End2Hol")
+        End Sub
     End Class
     
 End Class

@@ -7,6 +7,482 @@ Partial Public Class valsaRixDataSet
     Partial Public Class tblOvertimeDataTable
         Inherits Global.System.Data.TypedTableBase(Of tblOvertimeRow)
         
+        Private columnidxOvertime As Global.System.Data.DataColumn
+        
+        Private columnNameOvertime As Global.System.Data.DataColumn
+        
+        Private columnIncludeVacation As Global.System.Data.DataColumn
+        
+        Private columnIncludeSick As Global.System.Data.DataColumn
+        
+        Private columnIncludeHoliday As Global.System.Data.DataColumn
+        
+        Private columnIncludePTO As Global.System.Data.DataColumn
+        
+        Private columnIncludeJury As Global.System.Data.DataColumn
+        
+        Private columnIncludeBereavement As Global.System.Data.DataColumn
+        
+        Private columnRate1Multiplier As Global.System.Data.DataColumn
+        
+        Private columnRate1DayEnable As Global.System.Data.DataColumn
+        
+        Private columnRate1DayHours As Global.System.Data.DataColumn
+        
+        Private columnRate1WeekEnable As Global.System.Data.DataColumn
+        
+        Private columnRate1WeekHours As Global.System.Data.DataColumn
+        
+        Private columnRate1HolidayEnable As Global.System.Data.DataColumn
+        
+        Private columnRate1HolidayHours As Global.System.Data.DataColumn
+        
+        Private columnRate17thDayEnable As Global.System.Data.DataColumn
+        
+        Private columnRate17thDayHours As Global.System.Data.DataColumn
+        
+        Private columnRate16thDayEnable As Global.System.Data.DataColumn
+        
+        Private columnRate16thDayHours As Global.System.Data.DataColumn
+        
+        Private columnRate1SatEnable As Global.System.Data.DataColumn
+        
+        Private columnRate1SatHours As Global.System.Data.DataColumn
+        
+        Private columnRate1SunEnable As Global.System.Data.DataColumn
+        
+        Private columnRate1SunHours As Global.System.Data.DataColumn
+        
+        Private columnRate2Multiplier As Global.System.Data.DataColumn
+        
+        Private columnRate2DayEnable As Global.System.Data.DataColumn
+        
+        Private columnRate2DayHours As Global.System.Data.DataColumn
+        
+        Private columnRate2WeekEnable As Global.System.Data.DataColumn
+        
+        Private columnRate2WeekHours As Global.System.Data.DataColumn
+        
+        Private columnRate2HolidayEnable As Global.System.Data.DataColumn
+        
+        Private columnRate2HolidayHours As Global.System.Data.DataColumn
+        
+        Private columnRate27thDayEnable As Global.System.Data.DataColumn
+        
+        Private columnRate27thDayHours As Global.System.Data.DataColumn
+        
+        Private columnRate26thDayEnable As Global.System.Data.DataColumn
+        
+        Private columnRate26thDayHours As Global.System.Data.DataColumn
+        
+        Private columnRate2SatEnable As Global.System.Data.DataColumn
+        
+        Private columnRate2SatHours As Global.System.Data.DataColumn
+        
+        Private columnRate2SunEnable As Global.System.Data.DataColumn
+        
+        Private columnRate2SunHours As Global.System.Data.DataColumn
+        
+        Private columnRate3Multiplier As Global.System.Data.DataColumn
+        
+        Private columnRate3DayEnable As Global.System.Data.DataColumn
+        
+        Private columnRate3DayHours As Global.System.Data.DataColumn
+        
+        Private columnRate3WeekEnable As Global.System.Data.DataColumn
+        
+        Private columnRate3WeekHours As Global.System.Data.DataColumn
+        
+        Private columnRate3HolidayEnable As Global.System.Data.DataColumn
+        
+        Private columnRate3HolidayHours As Global.System.Data.DataColumn
+        
+        Private columnRate37thDayEnable As Global.System.Data.DataColumn
+        
+        Private columnRate37thDayHours As Global.System.Data.DataColumn
+        
+        Private columnRate36thDayEnable As Global.System.Data.DataColumn
+        
+        Private columnRate36thDayHours As Global.System.Data.DataColumn
+        
+        Private columnRate3SatEnable As Global.System.Data.DataColumn
+        
+        Private columnRate3SatHours As Global.System.Data.DataColumn
+        
+        Private columnRate3SunEnable As Global.System.Data.DataColumn
+        
+        Private columnRate3SunHours As Global.System.Data.DataColumn
+        
+        Private columnSortPriority As Global.System.Data.DataColumn
+        
+        Private columnEnableDayPart1 As Global.System.Data.DataColumn
+        
+        Private columnEnableDayPart2 As Global.System.Data.DataColumn
+        
+        Private columnEnableDayPart3 As Global.System.Data.DataColumn
+        
+        Private columnEnableDayPart4 As Global.System.Data.DataColumn
+        
+        Private columnEnableDayPart5 As Global.System.Data.DataColumn
+        
+        Private columnEnableDayPart6 As Global.System.Data.DataColumn
+        
+        Private columnptrDayPart1 As Global.System.Data.DataColumn
+        
+        Private columnptrDayPart2 As Global.System.Data.DataColumn
+        
+        Private columnptrDayPart3 As Global.System.Data.DataColumn
+        
+        Private columnptrDayPart4 As Global.System.Data.DataColumn
+        
+        Private columnptrDayPart5 As Global.System.Data.DataColumn
+        
+        Private columnptrDayPart6 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblOvertime"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property IncludeVacationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIncludeVacation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property IncludeSickColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIncludeSick
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property IncludeHolidayColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIncludeHoliday
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property IncludePTOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIncludePTO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property IncludeJuryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIncludeJury
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property IncludeBereavementColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIncludeBereavement
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate1MultiplierColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate1Multiplier
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate1DayEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate1DayEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate1DayHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate1DayHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate1WeekEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate1WeekEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate1WeekHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate1WeekHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate1HolidayEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate1HolidayEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate1HolidayHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate1HolidayHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate17thDayEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate17thDayEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate17thDayHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate17thDayHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate16thDayEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate16thDayEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate16thDayHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate16thDayHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate1SatEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate1SatEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate1SatHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate1SatHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate1SunEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate1SunEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate1SunHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate1SunHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate2MultiplierColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate2Multiplier
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate2DayEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate2DayEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate2DayHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate2DayHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate2WeekEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate2WeekEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate2WeekHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate2WeekHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate2HolidayEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate2HolidayEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate2HolidayHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate2HolidayHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate27thDayEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate27thDayEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate27thDayHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate27thDayHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate26thDayEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate26thDayEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate26thDayHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate26thDayHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate2SatEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate2SatEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate2SatHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate2SatHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate2SunEnableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate2SunEnable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate2SunHoursColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate2SunHours
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property Rate3MultiplierColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRate3Multiplier
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property idxOvertimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnidxOvertime
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event tblOvertimeRowChanging As tblOvertimeRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event tblOvertimeRowChanged As tblOvertimeRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event tblOvertimeRowDeleting As tblOvertimeRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event tblOvertimeRowDeleted As tblOvertimeRowChangeEventHandler
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub InitVars()
@@ -484,6 +960,123 @@ Partial Public Class valsaRixDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event tblPayTypeRowDeleted As tblPayTypeRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnidxPayType = MyBase.Columns("idxPayType")
+            Me.columnNamePayType = MyBase.Columns("NamePayType")
+            Me.columnOTQualify = MyBase.Columns("OTQualify")
+            Me.columnptrOvertime = MyBase.Columns("ptrOvertime")
+            Me.columnSickQualify = MyBase.Columns("SickQualify")
+            Me.columnVacQualify = MyBase.Columns("VacQualify")
+            Me.columnHolQualify = MyBase.Columns("HolQualify")
+            Me.columnPTOQualify = MyBase.Columns("PTOQualify")
+            Me.columnJuryQualify = MyBase.Columns("JuryQualify")
+            Me.columnBereavementQualify = MyBase.Columns("BereavementQualify")
+            Me.columnHourly = MyBase.Columns("Hourly")
+            Me.columnSalaryFixed = MyBase.Columns("SalaryFixed")
+            Me.columnSalaryHours = MyBase.Columns("SalaryHours")
+            Me.columnSortPriority = MyBase.Columns("SortPriority")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnidxPayType = New Global.System.Data.DataColumn("idxPayType", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidxPayType)
+            Me.columnNamePayType = New Global.System.Data.DataColumn("NamePayType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNamePayType)
+            Me.columnOTQualify = New Global.System.Data.DataColumn("OTQualify", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOTQualify)
+            Me.columnptrOvertime = New Global.System.Data.DataColumn("ptrOvertime", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnptrOvertime)
+            Me.columnSickQualify = New Global.System.Data.DataColumn("SickQualify", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSickQualify)
+            Me.columnVacQualify = New Global.System.Data.DataColumn("VacQualify", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVacQualify)
+            Me.columnHolQualify = New Global.System.Data.DataColumn("HolQualify", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHolQualify)
+            Me.columnPTOQualify = New Global.System.Data.DataColumn("PTOQualify", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPTOQualify)
+            Me.columnJuryQualify = New Global.System.Data.DataColumn("JuryQualify", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJuryQualify)
+            Me.columnBereavementQualify = New Global.System.Data.DataColumn("BereavementQualify", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBereavementQualify)
+            Me.columnHourly = New Global.System.Data.DataColumn("Hourly", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHourly)
+            Me.columnSalaryFixed = New Global.System.Data.DataColumn("SalaryFixed", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSalaryFixed)
+            Me.columnSalaryHours = New Global.System.Data.DataColumn("SalaryHours", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSalaryHours)
+            Me.columnSortPriority = New Global.System.Data.DataColumn("SortPriority", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSortPriority)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidxPayType}, true))
+            Me.columnidxPayType.AllowDBNull = false
+            Me.columnidxPayType.Unique = true
+        End Sub
+    End Class    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class tblPersonDataTable
+        Inherits Global.System.Data.TypedTableBase(Of tblPersonRow)
+        
+        Private columnidxPerson As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblPerson"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property idxPersonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnidxPerson
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnidxPerson = MyBase.Columns("idxPerson")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnidxPerson = New Global.System.Data.DataColumn("idxPerson", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidxPerson)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidxPerson}, true))
+            Me.columnidxPerson.AllowDBNull = false
+            Me.columnidxPerson.Unique = true
+        End Sub
         
     End Class
     

@@ -7,6 +7,140 @@ Partial Public Class valsaRixDataSet
     Partial Public Class tblProfileDataTable
         Inherits Global.System.Data.TypedTableBase(Of tblProfileRow)
         
+        Private columnidxProfile As Global.System.Data.DataColumn
+        
+        Private columnptrPerson As Global.System.Data.DataColumn
+        
+        Private columnUserID As Global.System.Data.DataColumn
+        
+        Private columnNameDisplay As Global.System.Data.DataColumn
+        
+        Private columnNameLong As Global.System.Data.DataColumn
+        
+        Private columniButton As Global.System.Data.DataColumn
+        
+        Private columniButtonFamily As Global.System.Data.DataColumn
+        
+        Private columniButtonCS As Global.System.Data.DataColumn
+        
+        Private columniButtonColor As Global.System.Data.DataColumn
+        
+        Private columnActive As Global.System.Data.DataColumn
+        
+        Private columnProfileType As Global.System.Data.DataColumn
+        
+        Private columnIDEnable As Global.System.Data.DataColumn
+        
+        Private columnPIN As Global.System.Data.DataColumn
+        
+        Private columnPINEnable As Global.System.Data.DataColumn
+        
+        Private columnAutoLunch As Global.System.Data.DataColumn
+        
+        Private columnAutoLunchTime As Global.System.Data.DataColumn
+        
+        Private columnForcedInOut As Global.System.Data.DataColumn
+        
+        Private columnSnapToEnable As Global.System.Data.DataColumn
+        
+        Private columnOnTimeEnable As Global.System.Data.DataColumn
+        
+        Private columnAltID As Global.System.Data.DataColumn
+        
+        Private columnTitle As Global.System.Data.DataColumn
+        
+        Private columnDateStart As Global.System.Data.DataColumn
+        
+        Private columnDateEnd As Global.System.Data.DataColumn
+        
+        Private columnPayRate As Global.System.Data.DataColumn
+        
+        Private columnQuickbooksID As Global.System.Data.DataColumn
+        
+        Private columnptrCompany As Global.System.Data.DataColumn
+        
+        Private columnptrShift As Global.System.Data.DataColumn
+        
+        Private columnptrDepartment As Global.System.Data.DataColumn
+        
+        Private columnptrPayType As Global.System.Data.DataColumn
+        
+        Private columnptrHoliday As Global.System.Data.DataColumn
+        
+        Private columnptrLocation As Global.System.Data.DataColumn
+        
+        Private columnPrompt1Enable As Global.System.Data.DataColumn
+        
+        Private columnptrJob1 As Global.System.Data.DataColumn
+        
+        Private columnDeptChangeEnable As Global.System.Data.DataColumn
+        
+        Private columnShiftChangeEnable As Global.System.Data.DataColumn
+        
+        Private columnKeyCodeEnable As Global.System.Data.DataColumn
+        
+        Private columnKeyCode As Global.System.Data.DataColumn
+        
+        Private columnDeleted As Global.System.Data.DataColumn
+        
+        Private columnException As Global.System.Data.DataColumn
+        
+        Private columnPayRate1 As Global.System.Data.DataColumn
+        
+        Private columnPayRate2 As Global.System.Data.DataColumn
+        
+        Private columnPayRate3 As Global.System.Data.DataColumn
+        
+        Private columnPayRate4 As Global.System.Data.DataColumn
+        
+        Private columnPayRate5 As Global.System.Data.DataColumn
+        
+        Private columnPayRate6 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblProfile"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ptrPersonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrPerson
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property idxProfileColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnidxProfile
+            End Get
+        End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public ReadOnly Property QuickbooksIDColumn() As Global.System.Data.DataColumn
@@ -424,6 +558,53 @@ Partial Public Class valsaRixDataSet
         Public Function NewtblProfileRow() As tblProfileRow
             Return CType(Me.NewRow,tblProfileRow)
         End Function
+        
+    End Class    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class tblPTODataTable
+        Inherits Global.System.Data.TypedTableBase(Of tblPTORow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblPTO"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitClass()
+        End Sub
         
     End Class
     

@@ -4,6 +4,454 @@ Partial Public Class valsaRixDataSet
     Partial Public Class tblTransactionsDataTable
         Inherits Global.System.Data.TypedTableBase(Of tblTransactionsRow)
         
+        Private columnidxTransaction As Global.System.Data.DataColumn
+        
+        Private columnptrProfile As Global.System.Data.DataColumn
+        
+        Private columnStatus As Global.System.Data.DataColumn
+        
+        Private columnTransDate As Global.System.Data.DataColumn
+        
+        Private columnCalcAsTransDate As Global.System.Data.DataColumn
+        
+        Private columnOnTimeStatus As Global.System.Data.DataColumn
+        
+        Private columnOnTimeAmount As Global.System.Data.DataColumn
+        
+        Private columnSnapped As Global.System.Data.DataColumn
+        
+        Private columnTransType As Global.System.Data.DataColumn
+        
+        Private columnAutoLunchValue As Global.System.Data.DataColumn
+        
+        Private columnptrDepartment As Global.System.Data.DataColumn
+        
+        Private columnptrShift As Global.System.Data.DataColumn
+        
+        Private columnptrLocation As Global.System.Data.DataColumn
+        
+        Private columnptrCompany As Global.System.Data.DataColumn
+        
+        Private columnTransTotal As Global.System.Data.DataColumn
+        
+        Private columnOutTransTotal As Global.System.Data.DataColumn
+        
+        Private columnDailyTotal As Global.System.Data.DataColumn
+        
+        Private columnWeekTotal As Global.System.Data.DataColumn
+        
+        Private columnRunningTotal As Global.System.Data.DataColumn
+        
+        Private columnDeleted As Global.System.Data.DataColumn
+        
+        Private columnModified As Global.System.Data.DataColumn
+        
+        Private columnInserted As Global.System.Data.DataColumn
+        
+        Private columnptrAccessUser As Global.System.Data.DataColumn
+        
+        Private columnNote As Global.System.Data.DataColumn
+        
+        Private columnStationName As Global.System.Data.DataColumn
+        
+        Private columnptrJob1 As Global.System.Data.DataColumn
+        
+        Private columninptrPrevTrans As Global.System.Data.DataColumn
+        
+        Private columninptrModified As Global.System.Data.DataColumn
+        
+        Private columnDollarAmount As Global.System.Data.DataColumn
+        
+        Private columnNotCurrent As Global.System.Data.DataColumn
+        
+        Private columnTimeAmount As Global.System.Data.DataColumn
+        
+        Private columnModifiedDate As Global.System.Data.DataColumn
+        
+        Private columnLeaveUnSnapped As Global.System.Data.DataColumn
+        
+        Private columnRegularTotal As Global.System.Data.DataColumn
+        
+        Private columnOT1Total As Global.System.Data.DataColumn
+        
+        Private columnOT2Total As Global.System.Data.DataColumn
+        
+        Private columnOT3Total As Global.System.Data.DataColumn
+        
+        Private columnRegularTime As Global.System.Data.DataColumn
+        
+        Private columnOT1 As Global.System.Data.DataColumn
+        
+        Private columnOT2 As Global.System.Data.DataColumn
+        
+        Private columnOT3 As Global.System.Data.DataColumn
+        
+        Private columnIgnore As Global.System.Data.DataColumn
+        
+        Private columnApproved As Global.System.Data.DataColumn
+        
+        Private columnApprovedBy As Global.System.Data.DataColumn
+        
+        Private columnSuppressLunch As Global.System.Data.DataColumn
+        
+        Private columnPR4Total As Global.System.Data.DataColumn
+        
+        Private columnPR5Total As Global.System.Data.DataColumn
+        
+        Private columnPR6Total As Global.System.Data.DataColumn
+        
+        Private columnPR4 As Global.System.Data.DataColumn
+        
+        Private columnPR5 As Global.System.Data.DataColumn
+        
+        Private columnPR6 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblTransactions"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property WeekTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWeekTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property RunningTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRunningTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property DeletedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeleted
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ModifiedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnModified
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property InsertedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInserted
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ptrAccessUserColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrAccessUser
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property NoteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNote
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property StationNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStationName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ptrJob1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrJob1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property inptrPrevTransColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninptrPrevTrans
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property inptrModifiedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninptrModified
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property DollarAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDollarAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property NotCurrentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNotCurrent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property TimeAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTimeAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ModifiedDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnModifiedDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property LeaveUnSnappedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeaveUnSnapped
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property RegularTotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRegularTotal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property OT1TotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOT1Total
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property OT2TotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOT2Total
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property OT3TotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOT3Total
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property RegularTimeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRegularTime
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property OT1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOT1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property OT2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOT2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property OT3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOT3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property IgnoreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIgnore
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ApprovedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnApproved
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ApprovedByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnApprovedBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property SuppressLunchColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSuppressLunch
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property PR4TotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPR4Total
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property PR5TotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPR5Total
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property PR6TotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPR6Total
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property PR4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPR4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property PR5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPR5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property PR6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPR6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ptrProfileColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrProfile
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ptrCompanyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrCompany
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ptrDepartmentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrDepartment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ptrLocationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrLocation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ptrShiftColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnptrShift
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event tblTransactionsRowChanging As tblTransactionsRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event tblTransactionsRowChanged As tblTransactionsRowChangeEventHandler
+        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event tblTransactionsRowDeleting As tblTransactionsRowChangeEventHandler
         
@@ -444,6 +892,27 @@ Partial Public Class valsaRixDataSet
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnidxVacation = MyBase.Columns("idxVacation")
+            Me.columnShortDescription = MyBase.Columns("ShortDescription")
+            Me.columnLongDescription = MyBase.Columns("LongDescription")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnidxVacation = New Global.System.Data.DataColumn("idxVacation", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidxVacation)
+            Me.columnShortDescription = New Global.System.Data.DataColumn("ShortDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShortDescription)
+            Me.columnLongDescription = New Global.System.Data.DataColumn("LongDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLongDescription)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnidxVacation}, true))
+            Me.columnidxVacation.AllowDBNull = false
+            Me.columnidxVacation.Unique = true
+        End Sub
     End Class
     
 End Class
