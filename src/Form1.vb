@@ -60,6 +60,9 @@ Public Class Form1
         My.Settings.Save()
 
         Me.TblCompanyTableAdapter.Fill(Me.ValsaRixDataSet.tblCompany)
+        ' Under Mono the bound combo box does not follow the binding source to its first row after
+        ' the fill, as it does on Windows, so the first company is selected here.
+        cboxCompany.SelectedIndex = 0
         cboxCompany.Text = ""
 
         Dim TblCompanyTableAdapter1 As New valsaRixDataSetTableAdapters.tblCompanyTableAdapter
@@ -90,7 +93,7 @@ Public Class Form1
 
         'put the payperiod folders into the combo box
         For i As Integer = 0 To length
-            payDateList.Add(FileList(i))
+            payDateList.Add(FileList(i).Substring(FileList(i).Length - 24, 24))
         Next
 
         cboxPayPeriod.Items.AddRange(payDateList.ToArray)
@@ -294,11 +297,11 @@ Public Class Form1
 
         Dim updateMDB As String
 
-        ' The selected item is rejoined with the data path and cboxCompany.Text, so it must be a
-        ' bare folder name and the company text must match its folder. The separator after the
-        ' data path doubles the one it already ends with, for example
+        ' The selected item is rejoined with the data path and the selected company's NameCompany,
+        ' its folder (Load clears the box's text), so it must be a bare folder name. The separator
+        ' after the data path doubles the one it already ends with, for example
         ' C:\TA\\Acme\<period>\ValsaRix.mdb, which Windows accepts.
-        updateMDB = valsaRixPath + "\" + cboxCompany.Text + "\" + payPeriodName + "\ValsaRix.mdb"
+        updateMDB = valsaRixPath + "\" + cboxCompany.SelectedItem("NameCompany") + "\" + payPeriodName + "\ValsaRix.mdb"
 
         'call the the change mbd with the new mdb path
         My.Settings.Item("valsaRixConnectionString") = TPChangeMDBDataSource(My.Settings.Item("valsaRixConnectionString"), updateMDB)
