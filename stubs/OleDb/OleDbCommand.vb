@@ -88,14 +88,11 @@ Namespace Global.System.Data.OleDb
         Inherits Collections.ObjectModel.Collection(Of OleDbParameter)
     End Class
 
+    ' Only the value is bound: OLE DB binds "?" parameters by position, not by name.
     Public Class OleDbParameter
-        Public Property ParameterName As String
-        Public Property SourceColumn As String
         Public Property Value As Object
 
         Public Sub New(name As String, dataType As OleDbType, size As Integer, direction As ParameterDirection, precision As Byte, scale As Byte, sourceColumn As String, sourceVersion As DataRowVersion, sourceColumnNullMapping As Boolean, value As Object)
-            Me.ParameterName = name
-            Me.SourceColumn = sourceColumn
             Me.Value = value
         End Sub
     End Class
