@@ -41,7 +41,7 @@ Public Class TableAdapterTests
     End Function
 
     ''' <summary>Calls the Update overload named: new values for the columns, the originals given.</summary>
-    Private Shared Function CallUpdate(adapter As Object, update As MethodInfo, originals As Dictionary(Of String, Object), seed As Integer) As Dictionary(Of String, Object)
+    Private Shared Function CallUpdate(adapter As Object, update As MethodInfo, originals As Dictionary(Of String, Object), seed As Integer) As (Count As Integer, Changed As Dictionary(Of String, Object))
         Dim changed As New Dictionary(Of String, Object)
         Dim args = update.GetParameters().Select(
             Function(p)
@@ -50,7 +50,7 @@ Public Class TableAdapterTests
                 changed(p.Name) = value
                 Return value
             End Function).ToArray()
-        Return New Dictionary(Of String, Object) From {{"count", update.Invoke(adapter, args)}, {"changed", changed}}
+        Return (CInt(update.Invoke(adapter, args)), changed)
     End Function
 
     ''' <summary>The table's only row, read back through the adapter's own connection.</summary>
@@ -80,8 +80,8 @@ Public Class TableAdapterTests
         Dim inserted = Insert(adapter, 1)
         AssertRowHolds(ReadBack(adapter, table), inserted)
         Dim result = CallUpdate(adapter, update, inserted, 100)
-        Assert.Equal(1, result("count"))
-        AssertRowHolds(ReadBack(adapter, table), DirectCast(result("changed"), Dictionary(Of String, Object)))
+        Assert.Equal(1, result.Count)
+        AssertRowHolds(ReadBack(adapter, table), result.Changed)
     End Sub
 
     <Fact>
@@ -112,7 +112,7 @@ Public Class TableAdapterTests
         Dim inserted = Insert(adapter, 1)
         Dim stale As New Dictionary(Of String, Object)(inserted)
         stale("Rate1DayHours") = CInt(stale("Rate1DayHours")) + 1
-        Assert.Equal(0, CallUpdate(adapter, Method(adapter, "Update"), stale, 100)("count"))
+        Assert.Equal(0, CallUpdate(adapter, Method(adapter, "Update"), stale, 100).Count)
         AssertRowHolds(ReadBack(adapter, "tblOvertime"), inserted)
     End Sub
 
