@@ -188,7 +188,7 @@ Public Class ExportClass
         Dim tpad As New valsaRixDataSetTableAdapters.tblProfileTableAdapter()
         ' False means the file is overwritten, not appended. The name gets a .csv extension, and
         ' the folder and name are joined with a backslash.
-        Dim strToFile As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(FileLoc & "\" & FileName & ".csv", False)
+        Using strToFile As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(FileLoc & "\" & FileName & ".csv", False)
         ' The first line is a version marker and the second is the column header. Data lines must
         ' keep the header's column order.
         strToFile.WriteLine(" ##Generic## V1.0")
@@ -382,7 +382,7 @@ Public Class ExportClass
                 strToFile.WriteLine(IID & "," & PayFrequency & "," & PayPeriodStart & "," & PayPeriodEnd & "," & EmployeeId & "," & EarningsCode & "," & PayHours & "," & 0 & "," & 0 & "," & WorkedDepartment & "," & RateCode)
             End If
         Next
-        strToFile.Close()
+        End Using
     End Sub
     ''' <summary>
     ''' Writes a single element with data as its text content. WriteString escapes characters such

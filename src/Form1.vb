@@ -48,6 +48,7 @@ Public Class Form1
         ' absent, and this call then throws. Value "0" is used as a folder prefix: file and folder
         ' names are appended to it directly, so it must end with a path separator.
         valsaRixPath = key.GetValue("0")
+        key.Close()
 
         Dim updateMDB As String
 
@@ -241,6 +242,7 @@ Public Class Form1
         key = Registry.CurrentUser.OpenSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\DataPath", True)
 
         valsaRixPath = key.GetValue("0")
+        key.Close()
 
         Dim companyName As String = ""
 
@@ -294,6 +296,7 @@ Public Class Form1
         key = Registry.CurrentUser.OpenSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\DataPath", True)
 
         valsaRixPath = key.GetValue("0")
+        key.Close()
 
         Dim updateMDB As String
 
@@ -343,6 +346,7 @@ Public Class Form1
 
 
         valsaRixPath = key.GetValue("0")
+        key.Close()
 
         ' The settings path is built the same way in Load, Export, Close and FormClosing. Changing
         ' its location means changing all four.
@@ -387,8 +391,9 @@ Public Class Form1
     End Sub
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
-        fbdFileLocation.ShowDialog()
-        txtboxFileLocation.Text = fbdFileLocation.SelectedPath
+        If fbdFileLocation.ShowDialog() = DialogResult.OK Then
+            txtboxFileLocation.Text = fbdFileLocation.SelectedPath
+        End If
 
     End Sub
 
@@ -403,6 +408,7 @@ Public Class Form1
         key = Registry.CurrentUser.OpenSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\DataPath", True)
 
         valsaRixPath = key.GetValue("0")
+        key.Close()
 
 
         Dim Path2 As String = System.IO.Path.Combine(valsaRixPath & "ExportDef", "tpExportSettings.xml")
@@ -449,6 +455,7 @@ Public Class Form1
         key = Registry.CurrentUser.OpenSubKey("Software\ZalvaRex Corporation\Time and Attendance IV\DataPath", True)
 
         valsaRixPath = key.GetValue("0")
+        key.Close()
 
         Dim Path2 As String = System.IO.Path.Combine(valsaRixPath & "ExportDef", "tpExportSettings.xml")
 

@@ -49,7 +49,7 @@ Friend Module TestHost
     End Sub
 
     ''' <summary>
-    ''' Runs action; every message box or dialog that it opens is read and closed. Returns the
+    ''' Runs action; every message box or dialog that it opens is read and answered OK. Returns the
     ''' message boxes' texts, or the dialogs' type names, in the order they opened.
     ''' </summary>
     Friend Function Answering(action As Action) As List(Of String)
@@ -61,7 +61,7 @@ Friend Module TestHost
                     If TypeOf open Is Exp_RunByADP.Form1 OrElse Not open.Visible Then Continue For
                     Dim text As FieldInfo = open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                     seen.Add(If(text Is Nothing, open.GetType().Name, CStr(text.GetValue(open))))
-                    open.Close()
+                    open.DialogResult = DialogResult.OK
                 Next
             End Sub
         timer.Start()
