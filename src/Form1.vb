@@ -23,16 +23,16 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '**************************************
-        Dim sAssemblyVersion As String
+        Dim sProductName As String
 
         ' Set persistent version
         Dim objAsmName As System.Reflection.AssemblyName
         objAsmName = System.Reflection.Assembly.GetExecutingAssembly.GetName
 
-        sAssemblyVersion = "Run by ADP Export"
+        sProductName = "Run by ADP Export"
 
         ' Set the form's caption to include the version.
-        Me.Text = sAssemblyVersion & "  Version:" & objAsmName.Version.Major & "." & _
+        Me.Text = sProductName & "  Version:" & objAsmName.Version.Major & "." & _
             objAsmName.Version.Minor & "   Build:" & _
             objAsmName.Version.Build
 
@@ -66,11 +66,6 @@ Public Class Form1
         cboxCompany.SelectedIndex = 0
         cboxCompany.Text = ""
 
-        Dim TblCompanyTableAdapter1 As New valsaRixDataSetTableAdapters.tblCompanyTableAdapter
-
-
-        TblCompanyTableAdapter1.GetData()
-
         Dim companyName As String
         ' Each company's pay periods live in a folder named exactly after its NameCompany value,
         ' under the data path.
@@ -89,11 +84,8 @@ Public Class Form1
         Dim payDateList As New List(Of String)
 
         'get the last half of the string for a pay period name
-        Dim length As Integer
-        length = FileList.Length - 1
-
         'put the payperiod folders into the combo box
-        For i As Integer = 0 To length
+        For i As Integer = 0 To FileList.Length - 1
             payDateList.Add(FileList(i).Substring(FileList(i).Length - 24, 24))
         Next
 
@@ -267,12 +259,9 @@ Public Class Form1
         Dim payDateList As New List(Of String)
 
         'get the last half of the string for a pay period name
-        Dim length As Integer
-        length = FileList.Length - 1
-
         'load the pre pend of the folder path off of the payperiod folder name
         'and put it into the combo box
-        For i As Integer = 0 To length
+        For i As Integer = 0 To FileList.Length - 1
             ' Only the last 24 characters of each folder path are kept, so pay-period folder names
             ' are taken to be exactly 24 characters long. A 40-character path keeps characters 16
             ' to 39. A path shorter than 24 characters throws ArgumentOutOfRangeException.
@@ -331,8 +320,6 @@ Public Class Form1
         ' period should be selected first.
         TotTable = totalsTableAdapter.GetDataByTot
 
-        Dim totalsTableCount As Integer = TotTable.Rows.Count
-
 
         '*******************************************************
         ' Save Export Definition Settings
@@ -350,13 +337,13 @@ Public Class Form1
 
         ' The settings path is built the same way in Load, Export, Close and FormClosing. Changing
         ' its location means changing all four.
-        Dim Path2 As String = System.IO.Path.Combine(valsaRixPath & "ExportDef", "tpExportSettings.xml")
+        Dim tpExportSettingsFile As String = System.IO.Path.Combine(valsaRixPath & "ExportDef", "tpExportSettings.xml")
 
         'Create object of class ExportClass
         Dim WriteXML As New ExportClass()
 
         'Call 'CreateXMLFile' Function of ExportClass class
-        WriteXML.CreateXMLFile(Path2, txtCompIID.Text, txtboxFileLocation.Text,
+        WriteXML.CreateXMLFile(tpExportSettingsFile, txtCompIID.Text, txtboxFileLocation.Text,
                                txtboxFileName.Text, txtRegular.Text, cboxRegRateCode.Text,
                                txtOT1.Text, cboxOT1RateCode.Text,
                                txtOT2.Text, cboxOT2RateCode.Text,
@@ -375,11 +362,8 @@ Public Class Form1
 
         For x As Integer = 0 To TotTable.Rows.Count - 1
 
-            Dim Path2x As String = System.IO.Path.Combine(valsaRixPath & "ExportDef", "tpExportSettings.xml")
-
-
             WriteOutput.WriteOutputFile(TotTable, cboxPayPeriod.SelectedItem, txtboxFileName.Text,
-                                        txtboxFileLocation.Text, Path2x)
+                                        txtboxFileLocation.Text, tpExportSettingsFile)
 
 
         Next
@@ -411,14 +395,14 @@ Public Class Form1
         key.Close()
 
 
-        Dim Path2 As String = System.IO.Path.Combine(valsaRixPath & "ExportDef", "tpExportSettings.xml")
+        Dim tpExportSettingsFile As String = System.IO.Path.Combine(valsaRixPath & "ExportDef", "tpExportSettings.xml")
 
 
         'Create object of class ExportClass
-        Dim Registryupdates As New ExportClass()
+        Dim WriteXML As New ExportClass()
 
         'Call 'CreateXMLFile' Function of ExportClass class
-        Registryupdates.CreateXMLFile(Path2, txtCompIID.Text, txtboxFileLocation.Text,
+        WriteXML.CreateXMLFile(tpExportSettingsFile, txtCompIID.Text, txtboxFileLocation.Text,
                                txtboxFileName.Text, txtRegular.Text, cboxRegRateCode.Text,
                                txtOT1.Text, cboxOT1RateCode.Text,
                                txtOT2.Text, cboxOT2RateCode.Text,
@@ -457,12 +441,12 @@ Public Class Form1
         valsaRixPath = key.GetValue("0")
         key.Close()
 
-        Dim Path2 As String = System.IO.Path.Combine(valsaRixPath & "ExportDef", "tpExportSettings.xml")
+        Dim tpExportSettingsFile As String = System.IO.Path.Combine(valsaRixPath & "ExportDef", "tpExportSettings.xml")
 
 
-        Dim Registryupdates As New ExportClass()
+        Dim WriteXML As New ExportClass()
 
-        Registryupdates.CreateXMLFile(Path2, txtCompIID.Text, txtboxFileLocation.Text,
+        WriteXML.CreateXMLFile(tpExportSettingsFile, txtCompIID.Text, txtboxFileLocation.Text,
                               txtboxFileName.Text, txtRegular.Text, cboxRegRateCode.Text,
                               txtOT1.Text, cboxOT1RateCode.Text,
                               txtOT2.Text, cboxOT2RateCode.Text,
