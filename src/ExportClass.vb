@@ -146,31 +146,31 @@ Public Class ExportClass
         Writer.WriteStartElement("configuration")
 
         'Start Our Tree of nodes
-        createNode1("CompanyIID", COIID, Writer)
-        createNode1("FileLocation", FileLoc, Writer)
-        createNode1("FileName", FileNam, Writer)
+        createNode("CompanyIID", COIID, Writer)
+        createNode("FileLocation", FileLoc, Writer)
+        createNode("FileName", FileNam, Writer)
 
         'Text Transfes
-        createNode1("Regular", RegText, Writer)
-        createNode1("RegRateCode", RegRateCode, Writer)
-        createNode1("OT1", OT1Text, Writer)
-        createNode1("OT1RateCode", OT1RateCode, Writer)
-        createNode1("OT2", OT2Text, Writer)
-        createNode1("OT2RateCode", OT2RateCode, Writer)
-        createNode1("OT3", OT3Text, Writer)
-        createNode1("OT3RateCode", OT3RateCode, Writer)
-        createNode1("Vacation", VacText, Writer)
-        createNode1("VacRateCode", VacRateCode, Writer)
-        createNode1("Holiday", HolText, Writer)
-        createNode1("HolRateCode", HolRateCode, Writer)
-        createNode1("Sick", SicText, Writer)
-        createNode1("SicRateCode", SicRateCode, Writer)
-        createNode1("PTO", PTOText, Writer)
-        createNode1("PTORateCode", PTORateCode, Writer)
-        createNode1("Jury", JurText, Writer)
-        createNode1("JurRateCode", JurRateCode, Writer)
-        createNode1("Bereavement", BerText, Writer)
-        createNode1("BerRateCode", BerRateCode, Writer)
+        createNode("Regular", RegText, Writer)
+        createNode("RegRateCode", RegRateCode, Writer)
+        createNode("OT1", OT1Text, Writer)
+        createNode("OT1RateCode", OT1RateCode, Writer)
+        createNode("OT2", OT2Text, Writer)
+        createNode("OT2RateCode", OT2RateCode, Writer)
+        createNode("OT3", OT3Text, Writer)
+        createNode("OT3RateCode", OT3RateCode, Writer)
+        createNode("Vacation", VacText, Writer)
+        createNode("VacRateCode", VacRateCode, Writer)
+        createNode("Holiday", HolText, Writer)
+        createNode("HolRateCode", HolRateCode, Writer)
+        createNode("Sick", SicText, Writer)
+        createNode("SicRateCode", SicRateCode, Writer)
+        createNode("PTO", PTOText, Writer)
+        createNode("PTORateCode", PTORateCode, Writer)
+        createNode("Jury", JurText, Writer)
+        createNode("JurRateCode", JurRateCode, Writer)
+        createNode("Bereavement", BerText, Writer)
+        createNode("BerRateCode", BerRateCode, Writer)
 
         'close start tag settings
         Writer.WriteEndElement()
@@ -181,11 +181,11 @@ Public Class ExportClass
         Writer.Close()
     End Sub
     ''' <summary>
-    ''' Writes one CSV line per positive hour type for each row of dr. Each row needs ptrProfile,
-    ''' ClockedTotal, RegularTotal, the six leave totals and OT1 to OT3, all in minutes.
+    ''' Writes one CSV line per positive hour type for each row of totalsTable. Each row needs
+    ''' ptrProfile, ClockedTotal, RegularTotal, the six leave totals and OT1 to OT3, all in minutes.
     ''' </summary>
-    Public Sub WriteOutputFile(dr As DataTable, pppath As String, FileName As String, FileLoc As String, settingsfile As String)
-        Dim tpad As New valsaRixDataSetTableAdapters.tblProfileTableAdapter()
+    Public Sub WriteOutputFile(totalsTable As DataTable, pppath As String, FileName As String, FileLoc As String, settingsfile As String)
+        Dim profileTableAdapter As New valsaRixDataSetTableAdapters.tblProfileTableAdapter()
         ' False means the file is overwritten, not appended. The name gets a .csv extension, and
         ' the folder and name are joined with a backslash.
         Using strToFile As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(FileLoc & "\" & FileName & ".csv", False)
@@ -193,22 +193,22 @@ Public Class ExportClass
         ' keep the header's column order.
         strToFile.WriteLine(" ##Generic## V1.0")
         strToFile.WriteLine("IID,Pay Frequency,Pay Period Start,Pay Period End,Employee ID, Earnings Code,Pay Hours,Dollars,Separate Check, Worked Department, Rate Code")
-        For i = 0 To dr.Rows.Count - 1
-            EmployeeId = tpad.FillByAltID(dr.Rows(i)("ptrProfile"))
-            WorkedDepartment = tpad.GetDeptNamebyidxProfile(dr.Rows(i)("ptrProfile"))
+        For i = 0 To totalsTable.Rows.Count - 1
+            EmployeeId = profileTableAdapter.FillByAltID(totalsTable.Rows(i)("ptrProfile"))
+            WorkedDepartment = profileTableAdapter.GetDeptNamebyidxProfile(totalsTable.Rows(i)("ptrProfile"))
             ' The company IID comes from the form's text box, not from the CompanyIID node in the
             ' settings file.
             IID = Form1.txtCompIID.Text
 
             'Paid Time
-            PayHours = dr.Rows(i)("ClockedTotal")
+            PayHours = totalsTable.Rows(i)("ClockedTotal")
 
-            Dim cotad As New valsaRixDataSetTableAdapters.tblCompanyTableAdapter
-            Dim cotb As valsaRixDataSet.tblCompanyDataTable
-            cotb = cotad.GetData
+            Dim companyTableAdapter As New valsaRixDataSetTableAdapters.tblCompanyTableAdapter
+            Dim companyTable As valsaRixDataSet.tblCompanyDataTable
+            companyTable = companyTableAdapter.GetData
             ' Any other Paycycle value leaves PayFrequency at whatever it held before, because
             ' these properties live on the instance. Rows(0) throws if the company table is empty.
-            Select Case CStr(cotb.Rows(0)("Paycycle"))
+            Select Case CStr(companyTable.Rows(0)("Paycycle"))
                 Case "Weekly"
                     PayFrequency = "W"
                 Case "Bi-Weekly"
@@ -219,16 +219,13 @@ Public Class ExportClass
                     PayFrequency = "S"
             End Select
 
-            Dim fold As String
             ' The path must end with the period dates. The last 10 characters are the end date,
             ' and the 10 characters that end 14 characters from the end are the start date. The
             ' path must be at least 24 characters long, or Substring throws.
-            fold = pppath.Substring(pppath.Length - 10, 10)
-            PayPeriodEnd = fold
+            PayPeriodEnd = pppath.Substring(pppath.Length - 10, 10)
             ' Start offset is Length - 24. That is 10 characters for the start date, 4 characters
             ' in between, then the 10-character end date.
-            Dim str As String = pppath.Substring(pppath.Length - 24, 10)
-            PayPeriodStart = str
+            PayPeriodStart = pppath.Substring(pppath.Length - 24, 10)
 
             Dim xmlRead As New XmlDocument()
             xmlRead.Load(settingsfile)
@@ -237,8 +234,8 @@ Public Class ExportClass
             Dim ConfigSet As XmlNodeList = xmlRead.DocumentElement.SelectNodes("/configuration")
             ' Lines are written only for totals above zero. The order is holiday, vacation, sick,
             ' PTO, jury, bereavement, OT1 to OT3, then regular.
-            If dr.Rows(i)("HolTotal") > 0 Then
-                Dim HolMins As Integer = dr.Rows(i)("HolTotal")
+            If totalsTable.Rows(i)("HolTotal") > 0 Then
+                Dim HolMins As Integer = totalsTable.Rows(i)("HolTotal")
                 ' Totals are stored in minutes and converted to hours with two decimals. For
                 ' example, 135 becomes 2.25 and 100 becomes 1.67. Math.Round rounds midpoints to
                 ' even.
@@ -256,8 +253,8 @@ Public Class ExportClass
                 strToFile.WriteLine(IID & "," & PayFrequency & "," & PayPeriodStart & "," & PayPeriodEnd & "," & EmployeeId & "," & EarningsCode & "," & PayHours & "," & 0 & "," & 0 & "," & WorkedDepartment & "," & RateCode)
             End If
 
-            If dr.Rows(i)("VacTotal") > 0 Then
-                Dim VacMins As Integer = dr.Rows(i)("VacTotal")
+            If totalsTable.Rows(i)("VacTotal") > 0 Then
+                Dim VacMins As Integer = totalsTable.Rows(i)("VacTotal")
                 PayHours = Math.Round(VacMins / 60, 2)
 
                 For Each node As XmlNode In ConfigSet
@@ -268,8 +265,8 @@ Public Class ExportClass
                 strToFile.WriteLine(IID & "," & PayFrequency & "," & PayPeriodStart & "," & PayPeriodEnd & "," & EmployeeId & "," & EarningsCode & "," & PayHours & "," & 0 & "," & 0 & "," & WorkedDepartment & "," & RateCode)
             End If
 
-            If dr.Rows(i)("SickTotal") > 0 Then
-                Dim SickMins As Integer = dr.Rows(i)("SickTotal")
+            If totalsTable.Rows(i)("SickTotal") > 0 Then
+                Dim SickMins As Integer = totalsTable.Rows(i)("SickTotal")
                 PayHours = Math.Round(SickMins / 60, 2)
 
                 For Each node As XmlNode In ConfigSet
@@ -280,8 +277,8 @@ Public Class ExportClass
                 strToFile.WriteLine(IID & "," & PayFrequency & "," & PayPeriodStart & "," & PayPeriodEnd & "," & EmployeeId & "," & EarningsCode & "," & PayHours & "," & 0 & "," & 0 & "," & WorkedDepartment & "," & RateCode)
             End If
 
-            If dr.Rows(i)("PTOTotal") > 0 Then
-                Dim PTOMins As Integer = dr.Rows(i)("PTOTotal")
+            If totalsTable.Rows(i)("PTOTotal") > 0 Then
+                Dim PTOMins As Integer = totalsTable.Rows(i)("PTOTotal")
                 PayHours = Math.Round(PTOMins / 60, 2)
 
                 For Each node As XmlNode In ConfigSet
@@ -292,8 +289,8 @@ Public Class ExportClass
                 strToFile.WriteLine(IID & "," & PayFrequency & "," & PayPeriodStart & "," & PayPeriodEnd & "," & EmployeeId & "," & EarningsCode & "," & PayHours & "," & 0 & "," & 0 & "," & WorkedDepartment & "," & RateCode)
             End If
 
-            If dr.Rows(i)("JuryTotal") > 0 Then
-                Dim JuryMins As Integer = dr.Rows(i)("JuryTotal")
+            If totalsTable.Rows(i)("JuryTotal") > 0 Then
+                Dim JuryMins As Integer = totalsTable.Rows(i)("JuryTotal")
                 PayHours = Math.Round(JuryMins / 60, 2)
 
                 For Each node As XmlNode In ConfigSet
@@ -304,8 +301,8 @@ Public Class ExportClass
                 strToFile.WriteLine(IID & "," & PayFrequency & "," & PayPeriodStart & "," & PayPeriodEnd & "," & EmployeeId & "," & EarningsCode & "," & PayHours & "," & 0 & "," & 0 & "," & WorkedDepartment & "," & RateCode)
             End If
 
-            If dr.Rows(i)("BereavementTotal") > 0 Then
-                Dim BerMins As Integer = dr.Rows(i)("BereavementTotal")
+            If totalsTable.Rows(i)("BereavementTotal") > 0 Then
+                Dim BerMins As Integer = totalsTable.Rows(i)("BereavementTotal")
                 PayHours = Math.Round(BerMins / 60, 2)
 
                 For Each node As XmlNode In ConfigSet
@@ -317,8 +314,8 @@ Public Class ExportClass
             End If
 
 
-            If dr.Rows(i)("OT1") > 0 Then
-                Dim OT1Mins As Integer = dr.Rows(i)("OT1")
+            If totalsTable.Rows(i)("OT1") > 0 Then
+                Dim OT1Mins As Integer = totalsTable.Rows(i)("OT1")
                 PayHours = Math.Round(OT1Mins / 60, 2)
 
                 For Each node As XmlNode In ConfigSet
@@ -329,8 +326,8 @@ Public Class ExportClass
                 strToFile.WriteLine(IID & "," & PayFrequency & "," & PayPeriodStart & "," & PayPeriodEnd & "," & EmployeeId & "," & EarningsCode & "," & PayHours & "," & 0 & "," & 0 & "," & WorkedDepartment & "," & RateCode)
             End If
 
-            If dr.Rows(i)("OT2") > 0 Then
-                Dim OT2Mins As Integer = dr.Rows(i)("OT2")
+            If totalsTable.Rows(i)("OT2") > 0 Then
+                Dim OT2Mins As Integer = totalsTable.Rows(i)("OT2")
                 PayHours = Math.Round(OT2Mins / 60, 2)
 
                 For Each node As XmlNode In ConfigSet
@@ -341,8 +338,8 @@ Public Class ExportClass
                 strToFile.WriteLine(IID & "," & PayFrequency & "," & PayPeriodStart & "," & PayPeriodEnd & "," & EmployeeId & "," & EarningsCode & "," & PayHours & "," & 0 & "," & 0 & "," & WorkedDepartment & "," & RateCode)
             End If
 
-            If dr.Rows(i)("OT3") > 0 Then
-                Dim OT3Mins As Integer = dr.Rows(i)("OT3")
+            If totalsTable.Rows(i)("OT3") > 0 Then
+                Dim OT3Mins As Integer = totalsTable.Rows(i)("OT3")
                 PayHours = Math.Round(OT3Mins / 60, 2)
 
                 For Each node As XmlNode In ConfigSet
@@ -355,13 +352,13 @@ Public Class ExportClass
 
             ' This is the sum of the six leave totals, in minutes. It picks which minute count
             ' feeds the regular line below.
-            Dim UCTotalRows As String = dr.Rows(i)("HolTotal") + dr.Rows(i)("VacTotal") + dr.Rows(i)("SickTotal") + dr.Rows(i)("PTOTotal") + dr.Rows(i)("JuryTotal") + dr.Rows(i)("BereavementTotal")
+            Dim LeaveMins As Double = totalsTable.Rows(i)("HolTotal") + totalsTable.Rows(i)("VacTotal") + totalsTable.Rows(i)("SickTotal") + totalsTable.Rows(i)("PTOTotal") + totalsTable.Rows(i)("JuryTotal") + totalsTable.Rows(i)("BereavementTotal")
             ' If RegularTotal is greater than the leave sum, the regular line uses ClockedTotal.
             ' Otherwise it uses RegularTotal. For example, with RegularTotal 2400 and a leave sum
             ' of 480, the line gets ClockedTotal. And evaluates both sides, so both columns are
             ' always read.
-            If dr.Rows(i)("ClockedTotal") > 0 And dr.Rows(i)("RegularTotal") > UCTotalRows Then
-                Dim RegMins As Integer = dr.Rows(i)("ClockedTotal")
+            If totalsTable.Rows(i)("ClockedTotal") > 0 And totalsTable.Rows(i)("RegularTotal") > LeaveMins Then
+                Dim RegMins As Integer = totalsTable.Rows(i)("ClockedTotal")
                 PayHours = Math.Round(RegMins / 60, 2)
 
                 For Each node As XmlNode In ConfigSet
@@ -370,8 +367,8 @@ Public Class ExportClass
                 Next
 
                 strToFile.WriteLine(IID & "," & PayFrequency & "," & PayPeriodStart & "," & PayPeriodEnd & "," & EmployeeId & "," & EarningsCode & "," & PayHours & "," & 0 & "," & 0 & "," & WorkedDepartment & "," & RateCode)
-            ElseIf dr.Rows(i)("ClockedTotal") > 0 Then
-                Dim RegMins As Integer = dr.Rows(i)("RegularTotal")
+            ElseIf totalsTable.Rows(i)("ClockedTotal") > 0 Then
+                Dim RegMins As Integer = totalsTable.Rows(i)("RegularTotal")
                 PayHours = Math.Round(RegMins / 60, 2)
 
                 For Each node As XmlNode In ConfigSet
@@ -388,7 +385,7 @@ Public Class ExportClass
     ''' Writes a single element with data as its text content. WriteString escapes characters such
     ''' as &lt; and &amp;.
     ''' </summary>
-    Private Sub createNode1(ByVal element As String, ByVal data As String, ByVal writer As XmlTextWriter)
+    Private Sub createNode(ByVal element As String, ByVal data As String, ByVal writer As XmlTextWriter)
         writer.WriteStartElement(element)
         writer.WriteString(data)
         writer.WriteEndElement()
